@@ -4,7 +4,6 @@ Imports System.Windows.Forms
 Imports System.Drawing.FontFamily
 Imports System.Drawing.RectangleF
 Imports System.Drawing.Drawing2D
-Imports System.Drawing.SystemIcons
 Imports System.Drawing.Font
 Imports System.Drawing.FontStyle
 Imports System.Drawing.Pen
@@ -160,7 +159,7 @@ Public Class Form1
         Dim newfilename As String
         Dim newfile As String
         newfile = Application.StartupPath + "\data\mac.exe"
-        newfilename = a + "\mac.exe"
+        newfilename = a + "mac.exe"
         Dim fileExists As Boolean
 
         fileExists = File.Exists(newfile)
