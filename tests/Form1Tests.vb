@@ -50,12 +50,14 @@ Public Class Form1Tests
     <Fact>
     Public Sub CreateBootLogoAppliesTheChosenBitmapAndCancelLeavesAll()
         Dim form = OpenForm1()
-        File.WriteAllText("mine.bmp", "the user's bitmap")
+        ' In a folder of its own, so that the folder the dialog shows holds no bitmap.
+        Directory.CreateDirectory("pictures")
+        File.WriteAllText("pictures/mine.bmp", "the user's bitmap")
 
         Assert.Empty(Click(form.Button13))
         Assert.False(File.Exists("C:/boot.ini") OrElse File.Exists("C:/WINDOWS/boot.bmp"))
 
-        Assert.Single(Click(form.Button13, Path.GetFullPath("mine.bmp")))
+        Assert.Single(Click(form.Button13, Path.GetFullPath("pictures/mine.bmp")))
         Assert.Equal(form.TextBox1.Text, File.ReadAllText("C:/boot.ini"))
         Assert.Equal("the user's bitmap", File.ReadAllText("C:/WINDOWS/boot.bmp"))
     End Sub

@@ -13,8 +13,9 @@ Public MustInherit Class User
     Friend ReadOnly Forms As Global.Logonscreenchangerxp1._0._1.My.MyProject.MyForms = Global.Logonscreenchangerxp1._0._1.My.MyProject.Forms
     Protected Const Winlogon As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows NT\CurrentVersion\Winlogon"
 
+    Private ReadOnly drive As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+
     Public Sub New()
-        Dim drive = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(drive, "C:", "WINDOWS"))
         Environment.CurrentDirectory = drive
         Environment.SetEnvironmentVariable("windir", "C:/WINDOWS")
@@ -60,5 +61,10 @@ Public MustInherit Class User
     Public Sub Dispose() Implements IDisposable.Dispose
         Forms.Form1 = Nothing
         Forms.Form2 = Nothing
+        ' Mono's file dialog opens next time in the last folder it showed, so that folder stays; a
+        ' bitmap left in it would start Mono's thumbnail thread, which deadlocks with a quick answer.
+        For Each bitmap In Directory.GetFiles(drive, "*.bmp", SearchOption.AllDirectories)
+            File.Delete(bitmap)
+        Next
     End Sub
 End Class
