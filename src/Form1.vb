@@ -39,11 +39,11 @@ Public Class Form1
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
 
-        ' Appends TextBox1's boot entry to the end of boot.ini on every call and keeps the text
-        ' already there. The entry carries /bootlogo /noguiboot, which makes the loader show
-        ' boot.bmp from the Windows folder. boot.ini is written before the bitmap is copied, so a
-        ' failed copy still leaves the appended entry in place.
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        ' Appends TextBox1's boot entry to the end of boot.ini unless boot.ini already holds it,
+        ' and keeps the text already there. The entry carries /bootlogo /noguiboot, which makes
+        ' the loader show boot.bmp from the Windows folder. boot.ini is written before the bitmap
+        ' is copied, so a failed copy still leaves the appended entry in place.
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
 
         ' File.Delete raises no error when boot.bmp is absent, so the first apply works on a
         ' system that never had one.
@@ -57,7 +57,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
 
 
         System.IO.File.Delete(s + "\boot.bmp")
@@ -69,7 +69,7 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
 
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
         System.IO.File.Delete(s + "\boot.bmp")
         My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\mario.bmp", s + "\boot.bmp", True)
         message()
@@ -78,7 +78,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
 
 
         System.IO.File.Delete(s + "\boot.bmp")
@@ -88,7 +88,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
 
 
         System.IO.File.Delete(s + "\boot.bmp")
@@ -99,7 +99,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
         System.IO.File.Delete(s + "\boot.bmp")
         My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot3.bmp", s + "\boot.bmp", True)
         MsgBox("success")
@@ -108,7 +108,7 @@ Public Class Form1
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button7.Click
 
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
         System.IO.File.Delete(s + "\boot.bmp")
 
         My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot.bmp", s + "\boot.bmp", True)
@@ -269,7 +269,7 @@ Public Class Form1
         If (open.ShowDialog() = Windows.Forms.DialogResult.OK) Then
           
             ' Same order as the bundled images: boot entry appended first, then boot.bmp replaced.
-            My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+            If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
             System.IO.File.Delete(s + "\boot.bmp")
 
             My.Computer.FileSystem.CopyFile(open.FileName, s + "\boot.bmp", True)
@@ -312,7 +312,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button15.Click
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
 
         System.IO.File.Delete(s + "\boot.bmp")
         My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\4.bmp", s + "\boot.bmp", True)
@@ -322,7 +322,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button16.Click
-        My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
 
         System.IO.File.Delete(s + "\boot.bmp")
         My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\wl.bmp", s + "\boot.bmp", True)

@@ -18,8 +18,9 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub FeaturedBootScreensAppendTheEntryAndReplaceBootBmp()
+    Public Sub FeaturedBootScreensAppendTheEntryOnceAndReplaceBootBmp()
         Dim form = OpenForm1()
+        File.WriteAllText("C:/boot.ini", "[operating systems]" & vbCrLf)
         Dim screens = {(form.Button1, "boot1"), (form.Button2, "homer"), (form.Button3, "mario"), (form.Button4, "warp"), (form.Button5, "toon"),
                        (form.Button6, "boot3"), (form.Button7, "boot"), (form.Button15, "4"), (form.Button16, "wl")}
 
@@ -28,7 +29,7 @@ Public Class Form1Tests
             Assert.Equal(File.ReadAllBytes(Path.Combine(Application.StartupPath, "data", "files", screen.Item2 & ".bmp")), File.ReadAllBytes("C:/WINDOWS/boot.bmp"))
         Next
 
-        Assert.Equal(String.Concat(Enumerable.Repeat(form.TextBox1.Text, 9)), File.ReadAllText("C:/boot.ini"))
+        Assert.Equal("[operating systems]" & vbCrLf & form.TextBox1.Text, File.ReadAllText("C:/boot.ini"))
     End Sub
 
     <Fact>
