@@ -25,14 +25,14 @@ Public Class Form1
     ''' <summary>
     ''' windir has no trailing backslash, so every path built from it adds "\boot.bmp" itself.
     ''' </summary>
-    Public s As String = Environment.GetEnvironmentVariable("windir")
+    Public windowsFolder As String = Environment.GetEnvironmentVariable("windir")
 
     ''' <summary>
     ''' Root of the system drive, taken as the first three characters of windir; "C:\WINDOWS" gives
     ''' "C:\". boot.ini and the logon programs are placed here. A windir shorter than three
     ''' characters makes Substring throw while the form is being constructed.
     ''' </summary>
-    Public a As String = s.Substring(0, 3)
+    Public driveRoot As String = windowsFolder.Substring(0, 3)
     Private Sub message()
         MsgBox("Success ", MsgBoxStyle.Information, "Zenlano")
 
@@ -43,25 +43,25 @@ Public Class Form1
         ' and keeps the text already there. The entry carries /bootlogo /noguiboot, which makes
         ' the loader show boot.bmp from the Windows folder. boot.ini is written before the bitmap
         ' is copied, so a failed copy still leaves the appended entry in place.
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
 
         ' File.Delete raises no error when boot.bmp is absent, so the first apply works on a
         ' system that never had one.
-        System.IO.File.Delete(s + "\boot.bmp")
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
         ' The bundled image must exist under data\files next to the executable, or CopyFile throws
         ' after boot.ini has already changed.
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot1.bmp", s + "\boot.bmp", True)
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot1.bmp", windowsFolder + "\boot.bmp", True)
 
         message()
 
     End Sub
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
 
 
-        System.IO.File.Delete(s + "\boot.bmp")
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\homer.bmp", s + "\boot.bmp", True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\homer.bmp", windowsFolder + "\boot.bmp", True)
         message()
 
 
@@ -69,49 +69,49 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
 
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
-        System.IO.File.Delete(s + "\boot.bmp")
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\mario.bmp", s + "\boot.bmp", True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\mario.bmp", windowsFolder + "\boot.bmp", True)
         message()
 
 
     End Sub
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
 
 
-        System.IO.File.Delete(s + "\boot.bmp")
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\warp.bmp", s + "\boot.bmp", True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\warp.bmp", windowsFolder + "\boot.bmp", True)
         message()
 
     End Sub
 
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
 
 
-        System.IO.File.Delete(s + "\boot.bmp")
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\toon.bmp", s + "\boot.bmp", True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\toon.bmp", windowsFolder + "\boot.bmp", True)
         message()
 
 
     End Sub
 
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
-        System.IO.File.Delete(s + "\boot.bmp")
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot3.bmp", s + "\boot.bmp", True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot3.bmp", windowsFolder + "\boot.bmp", True)
         MsgBox("success")
 
     End Sub
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button7.Click
 
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
-        System.IO.File.Delete(s + "\boot.bmp")
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
 
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot.bmp", s + "\boot.bmp", True)
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\boot.bmp", windowsFolder + "\boot.bmp", True)
 
         message()
 
@@ -126,7 +126,7 @@ Public Class Form1
         Dim newfilename As String
         Dim newfile As String
         newfile = Application.StartupPath + "\data\leaves.exe"
-        newfilename = a + "leaves.exe"
+        newfilename = driveRoot + "leaves.exe"
         Dim fileExists As Boolean
 
         ' File.Copy below has no overwrite flag and throws if the target exists, so an earlier
@@ -159,7 +159,7 @@ Public Class Form1
         Dim newfilename As String
         Dim newfile As String
         newfile = Application.StartupPath + "\data\mac.exe"
-        newfilename = a + "mac.exe"
+        newfilename = driveRoot + "mac.exe"
         Dim fileExists As Boolean
 
         fileExists = File.Exists(newfile)
@@ -182,7 +182,7 @@ Public Class Form1
         Dim newfilename As String
         Dim newfile As String
         newfile = Application.StartupPath + "\data\merry.exe"
-        newfilename = a + "merry.exe"
+        newfilename = driveRoot + "merry.exe"
         Dim fileExists As Boolean
 
         fileExists = File.Exists(newfile)
@@ -224,7 +224,7 @@ Public Class Form1
             Dim source As String
             source = open.FileName
             Dim path As String
-            path = a + "skins"
+            path = driveRoot + "skins"
             Using zip1 As ZipFile = ZipFile.Read(source)
 
                 ' here, we extract every entry, but we could extract conditionally
@@ -239,7 +239,7 @@ Public Class Form1
             End Using
 
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(
- a + "skins", FileIO.SearchOption.SearchAllSubDirectories, "*.bmp")
+ driveRoot + "skins", FileIO.SearchOption.SearchAllSubDirectories, "*.bmp")
 
             Next
 
@@ -269,10 +269,10 @@ Public Class Form1
         If (open.ShowDialog() = Windows.Forms.DialogResult.OK) Then
           
             ' Same order as the bundled images: boot entry appended first, then boot.bmp replaced.
-            If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
-            System.IO.File.Delete(s + "\boot.bmp")
+            If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
+            System.IO.File.Delete(windowsFolder + "\boot.bmp")
 
-            My.Computer.FileSystem.CopyFile(open.FileName, s + "\boot.bmp", True)
+            My.Computer.FileSystem.CopyFile(open.FileName, windowsFolder + "\boot.bmp", True)
 
             message()
 
@@ -291,7 +291,7 @@ Public Class Form1
         Dim newfilename As String
         Dim newfile As String
         newfile = Application.StartupPath + "\data\black.exe"
-        newfilename = a + "black.exe"
+        newfilename = driveRoot + "black.exe"
         Dim fileExists As Boolean
 
         fileExists = File.Exists(newfile)
@@ -312,20 +312,20 @@ Public Class Form1
     End Sub
 
     Private Sub Button15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button15.Click
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
 
-        System.IO.File.Delete(s + "\boot.bmp")
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\4.bmp", s + "\boot.bmp", True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\4.bmp", windowsFolder + "\boot.bmp", True)
         message()
 
 
     End Sub
 
     Private Sub Button16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button16.Click
-        If Not (File.Exists(a + "boot.ini") AndAlso File.ReadAllText(a + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(a + "boot.ini", TextBox1.Text, True)
+        If Not (File.Exists(driveRoot + "boot.ini") AndAlso File.ReadAllText(driveRoot + "boot.ini").Contains(TextBox1.Text)) Then My.Computer.FileSystem.WriteAllText(driveRoot + "boot.ini", TextBox1.Text, True)
 
-        System.IO.File.Delete(s + "\boot.bmp")
-        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\wl.bmp", s + "\boot.bmp", True)
+        System.IO.File.Delete(windowsFolder + "\boot.bmp")
+        My.Computer.FileSystem.CopyFile(Application.StartupPath + "\data\files\wl.bmp", windowsFolder + "\boot.bmp", True)
         message()
 
 
@@ -344,7 +344,7 @@ Public Class Form1
             newfile = open.FileName
             ' The copy keeps the chosen file's own name at the drive root. A file already there
             ' with that name is replaced, including one that an earlier apply put there.
-            newfilename = a + Path.GetFileName(newfile)
+            newfilename = driveRoot + Path.GetFileName(newfile)
             Dim fileExists As Boolean
 
             fileExists = File.Exists(newfile)
