@@ -127,17 +127,13 @@ Public Class Form1
         Dim newfile As String
         newfile = Application.StartupPath + "\data\leaves.exe"
         newfilename = driveRoot + "leaves.exe"
-        Dim fileExists As Boolean
 
         ' File.Copy below has no overwrite flag and throws if the target exists, so an earlier
         ' copy is removed first. That removal runs only when the bundled program exists. If the
         ' program is missing, File.Copy throws FileNotFoundException and the registry stays
         ' unchanged.
-        fileExists = File.Exists(newfile)
-        If fileExists = True Then
-            Dim fileExists2 As Boolean
-            fileExists2 = File.Exists(newfilename)
-            If fileExists2 = True Then
+        If File.Exists(newfile) Then
+            If File.Exists(newfilename) Then
                 File.Delete(newfilename)
             End If
         End If
@@ -160,13 +156,8 @@ Public Class Form1
         Dim newfile As String
         newfile = Application.StartupPath + "\data\mac.exe"
         newfilename = driveRoot + "mac.exe"
-        Dim fileExists As Boolean
-
-        fileExists = File.Exists(newfile)
-        If fileExists = True Then
-            Dim fileExists2 As Boolean
-            fileExists2 = File.Exists(newfilename)
-            If fileExists2 = True Then
+        If File.Exists(newfile) Then
+            If File.Exists(newfilename) Then
                 File.Delete(newfilename)
             End If
         End If
@@ -183,13 +174,8 @@ Public Class Form1
         Dim newfile As String
         newfile = Application.StartupPath + "\data\merry.exe"
         newfilename = driveRoot + "merry.exe"
-        Dim fileExists As Boolean
-
-        fileExists = File.Exists(newfile)
-        If fileExists = True Then
-            Dim fileExists2 As Boolean
-            fileExists2 = File.Exists(newfilename)
-            If fileExists2 = True Then
+        If File.Exists(newfile) Then
+            If File.Exists(newfilename) Then
                 File.Delete(newfilename)
             End If
         End If
@@ -292,13 +278,8 @@ Public Class Form1
         Dim newfile As String
         newfile = Application.StartupPath + "\data\black.exe"
         newfilename = driveRoot + "black.exe"
-        Dim fileExists As Boolean
-
-        fileExists = File.Exists(newfile)
-        If fileExists = True Then
-            Dim fileExists2 As Boolean
-            fileExists2 = File.Exists(newfilename)
-            If fileExists2 = True Then
+        If File.Exists(newfile) Then
+            If File.Exists(newfilename) Then
                 File.Delete(newfilename)
             End If
         End If
@@ -345,13 +326,8 @@ Public Class Form1
             ' The copy keeps the chosen file's own name at the drive root. A file already there
             ' with that name is replaced, including one that an earlier apply put there.
             newfilename = driveRoot + Path.GetFileName(newfile)
-            Dim fileExists As Boolean
-
-            fileExists = File.Exists(newfile)
-            If fileExists = True Then
-                Dim fileExists2 As Boolean
-                fileExists2 = File.Exists(newfilename)
-                If fileExists2 = True Then
+            If File.Exists(newfile) Then
+                If File.Exists(newfilename) Then
                     File.Delete(newfilename)
                 End If
             End If
